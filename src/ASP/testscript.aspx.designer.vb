@@ -9,52 +9,7 @@ Namespace ASP
 <System.Runtime.CompilerServices.CompilerGlobalScope()>
 Public Class admin_powershellscripts_discovery_testscript_aspx
     Inherits Global.admin_powershellscripts_discovery_testscript
-
-    Protected WithEvents Literal1 As Global.System.Web.UI.WebControls.Literal
-    Protected WithEvents litHead As Global.System.Web.UI.WebControls.Literal
-    Protected WithEvents Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
-    Protected WithEvents Image2 As Global.System.Web.UI.WebControls.Image
-    Protected WithEvents editor As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents Hosts As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents InstanceNameDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents InstanceName As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents PortDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents Port As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents SQLPortDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents SQLPort As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents ServiceNameDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents ServiceName As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents DependenciesDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents DiscoverDependencies As Global.System.Web.UI.WebControls.CheckBoxList
-    Protected WithEvents OperatingSystemDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents LocalAdminGroupNameDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents AdminGroupName As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents AccountsToDiscoverDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents AccountsToDiscover As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents AccountsToExcludeDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents AccountsToExclude As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents PrivilegedAccountUserNameDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents PrivilegedAccountUserName As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents PrivilegedAccountPasswordDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents PrivilegedAccountPassword As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents EnablePasswordDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents EnablePassword As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents KeyTypeDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents KeyType As Global.System.Web.UI.WebControls.RadioButtonList
-    Protected WithEvents PrivilegedAccountPassPhraseDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents PassPhrase As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents PrivilegedAccountPrivKeyDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents PrivateKey As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents OutputDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents ResultsDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents Results As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents PermissionLabel As Global.System.Web.UI.WebControls.Label
-    Protected WithEvents RunScriptButton As Global.System.Web.UI.WebControls.LinkButton
-    Protected WithEvents ClearResultsButton As Global.System.Web.UI.WebControls.LinkButton
-    Protected WithEvents CancelButton As Global.System.Web.UI.WebControls.LinkButton
-    Protected WithEvents HiddenScript As Global.System.Web.UI.HtmlControls.HtmlTextArea
-    Protected WithEvents ScriptName As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Private Shared __initialized As Boolean
     Private Shared __fileDependencies As Object
@@ -1804,7 +1759,6 @@ Public Class admin_powershellscripts_discovery_testscript_aspx
         MyBase.FrameworkInitialize()
         Me.__BuildControlTree(Me)
         Me.AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <DebuggerNonUserCode()>
