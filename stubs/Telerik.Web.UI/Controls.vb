@@ -12,6 +12,15 @@ Namespace Telerik.Web.UI
 
     Public Class RadAjaxPanel
         Inherits Panel
+
+        ' Mono's HtmlTextWriter indents what a panel holds, and a text area would take that indent
+        ' into its text (Hosts would start with a tab): the content is written unindented.
+        Protected Overrides Sub RenderContents(ByVal writer As HtmlTextWriter)
+            Dim Indent As Integer = writer.Indent
+            writer.Indent = 0
+            MyBase.RenderContents(writer)
+            writer.Indent = Indent
+        End Sub
     End Class
 
     Public Class RadComboBoxItem
