@@ -74,9 +74,9 @@ Public Class PageJobs
     Public Sub RunScriptShowsTheMessageOfAScriptThatThrows()
         Dim Page As Client = New Client("admin").Open("1")
 
-        Dim Results As String = Page.Click("RunScriptButton", "HiddenScript", "Write-Output before" & vbLf & "throw ""boom on [HostName]""", "Hosts", "alpha")
+        Dim Results As String = Page.Click("RunScriptButton", "HiddenScript", "Write-Output before" & vbLf & "throw ""boom on <[HostName]>""", "Hosts", "alpha")
 
-        Assert.Matches("^Executing for Host 'alpha' at [^\r\n]+\.\rboom on alpha$", Results)
+        Assert.Matches("^Executing for Host 'alpha' at [^\r\n]+\.\rboom on <alpha>$", Results)
     End Sub
 
     <Fact>
