@@ -231,7 +231,7 @@ Partial Class admin_powershellscripts_discovery_testscript
 
         Dim hostList As String = Hosts.Text
 
-        For Each host As String In hostList.Split(CChar(vbLf))
+        For Each host As String In hostList.Replace(vbCrLf, vbLf).Split(CChar(vbLf))
 
             If host <> "" Then
 

@@ -58,6 +58,11 @@ Public Class PageJobs
         Assert.Contains("Host: BETA on port 5985", Results)
         Assert.DoesNotContain("bob", Results)
         Assert.Contains("hideLoadingImage();", Page.Body)
+
+        Results = Page.Click("RunScriptButton", "HiddenScript", "Write-Output ""[[HostName]]""", "Hosts", "alpha" & vbCrLf & vbCrLf & "beta" & vbCrLf)
+        Assert.Matches("^Executing for Host 'alpha' at [^\r\n]+\.\r\[alpha\]\r?\n", Results)
+        Assert.Contains("[beta]", Results)
+        Assert.Equal(2, Regex.Matches(Results, "Executing for Host").Count)
     End Sub
 
     <Fact>
