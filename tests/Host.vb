@@ -9,7 +9,8 @@ Public Class HostFixture
     Public Sub New()
         Site = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Root, "stubs", "host", "start") & """ " & Port) With {.UseShellExecute = False})
         For Attempt As Integer = 1 To 240
-            If New Client(Nothing).Get("/").Status = 401 Then Exit For
+            ' Mono's own answer for "/", past nginx's sign-in: the FastCGI server is up too
+            If New Client("admin").Get("/").Status = 404 Then Exit For
             Threading.Thread.Sleep(500)
         Next
     End Sub
