@@ -57,7 +57,7 @@ Partial Class admin_powershellscripts_discovery_testscript
 
         If dt.Rows.Count = 0 Then
 
-            Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod().Name.ToString
+            Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod().Name
             Response.Redirect("/error/recordnotfound.aspx", False)
 
         Else
@@ -86,7 +86,7 @@ Partial Class admin_powershellscripts_discovery_testscript
         dt = Script.QueryDiscoveryScripts(Request.QueryString("ScriptID"))
 
         If dt.Rows.Count = 0 Then
-            Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod().Name.ToString
+            Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod().Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             For Each row As DataRow In dt.Rows
@@ -290,7 +290,7 @@ Partial Class admin_powershellscripts_discovery_testscript
                 scriptOutput.AppendLine("Failure: Reserved word detected - script execution not allowed." & ControlChars.CrLf)
             End If
         Catch e1 As Exception
-            Return e1.Message.ToString()
+            Return e1.Message
         End Try
 
         Return scriptOutput.ToString()
@@ -338,18 +338,18 @@ Partial Class admin_powershellscripts_discovery_testscript
 
         updatedScript = Replace(updatedScript, "[HostName]", Common.EscapeSingleQuotes(HostName))
         updatedScript = Replace(updatedScript, "[Dependencies]", Common.EscapeSingleQuotes(scriptVariables))
-        updatedScript = Replace(updatedScript, "[SQLInstanceName]", Common.EscapeSingleQuotes(InstanceName.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[ServiceName]", Common.EscapeSingleQuotes(ServiceName.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[DatabasePort]", SQLPort.Text.ToString())
-        updatedScript = Replace(updatedScript, "[RemoteConnectionPort]", Port.Text.ToString())
+        updatedScript = Replace(updatedScript, "[SQLInstanceName]", Common.EscapeSingleQuotes(InstanceName.Text))
+        updatedScript = Replace(updatedScript, "[ServiceName]", Common.EscapeSingleQuotes(ServiceName.Text))
+        updatedScript = Replace(updatedScript, "[DatabasePort]", SQLPort.Text)
+        updatedScript = Replace(updatedScript, "[RemoteConnectionPort]", Port.Text)
         updatedScript = Replace(updatedScript, "[PasswordstateBinFolderPath]", PasswordstateBinFolderPath)
         updatedScript = Replace(updatedScript, "[OperatingSystem]", Common.EscapeSingleQuotes(OperatingSystems.SelectedValue))
-        updatedScript = Replace(updatedScript, "[AccountsToDiscover]", Common.EscapeSingleQuotes(AccountsToDiscover.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[AdminGroupName]", Common.EscapeSingleQuotes(AdminGroupName.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[AccountsToExclude]", Common.EscapeSingleQuotes(AccountsToExclude.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[PrivilegedAccountUserName]", Common.EscapeSingleQuotes(PrivilegedAccountUserName.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[PrivilegedAccountPassword]", Common.EscapeSingleQuotes(PrivilegedAccountPassword.Text.ToString()))
-        updatedScript = Replace(updatedScript, "[EnablePassword]", Common.EscapeSingleQuotes(EnablePassword.Text.ToString()))
+        updatedScript = Replace(updatedScript, "[AccountsToDiscover]", Common.EscapeSingleQuotes(AccountsToDiscover.Text))
+        updatedScript = Replace(updatedScript, "[AdminGroupName]", Common.EscapeSingleQuotes(AdminGroupName.Text))
+        updatedScript = Replace(updatedScript, "[AccountsToExclude]", Common.EscapeSingleQuotes(AccountsToExclude.Text))
+        updatedScript = Replace(updatedScript, "[PrivilegedAccountUserName]", Common.EscapeSingleQuotes(PrivilegedAccountUserName.Text))
+        updatedScript = Replace(updatedScript, "[PrivilegedAccountPassword]", Common.EscapeSingleQuotes(PrivilegedAccountPassword.Text))
+        updatedScript = Replace(updatedScript, "[EnablePassword]", Common.EscapeSingleQuotes(EnablePassword.Text))
         updatedScript = Replace(updatedScript, "[KeyType]", KeyType.SelectedValue)
         updatedScript = Replace(updatedScript, "[PrivilegedAccountPassPhrase]", Common.EscapeSingleQuotes(PassPhrase.Text))
         updatedScript = Replace(updatedScript, "[PrivilegedAccountPrivateKey]", Common.EscapeSingleQuotes(PrivateKey.Text))
