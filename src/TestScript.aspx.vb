@@ -47,13 +47,9 @@ Partial Class admin_powershellscripts_discovery_testscript
 
     Sub QueryOperatingSystems()
 
-        Dim ErrorMessage As String = ""
         Dim iCounter As Integer = 0
 
-        Dim dt As New DataTable()
-        Dim ReturnValue As String = ""
-
-        dt = Passwordstate.OperatingSystem.QueryWindowsLinuxOperatingSystems()
+        Dim dt As DataTable = Passwordstate.OperatingSystem.QueryWindowsLinuxOperatingSystems()
 
         If dt.Rows.Count = 0 Then
 
@@ -80,10 +76,7 @@ Partial Class admin_powershellscripts_discovery_testscript
 
     Sub PopulateFields()
 
-        Dim ErrorMessage As String = ""
-        Dim dt As New DataTable()
-
-        dt = Script.QueryDiscoveryScripts(Request.QueryString("ScriptID"))
+        Dim dt As DataTable = Script.QueryDiscoveryScripts(Request.QueryString("ScriptID"))
 
         If dt.Rows.Count = 0 Then
             Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod().Name
@@ -255,10 +248,9 @@ Partial Class admin_powershellscripts_discovery_testscript
 
         ' create Builder to receive all messages from running the script
         Dim scriptOutput As New StringBuilder()
-        Dim ok As Boolean = True
 
         ' Test for Reserved Words
-        ok = CheckForReservedWords(scriptText)
+        Dim ok As Boolean = CheckForReservedWords(scriptText)
 
         ' create the Shell object to run this script
         Try
@@ -332,9 +324,7 @@ Partial Class admin_powershellscripts_discovery_testscript
         Dim PasswordstateBinFolderPath As String = Request.PhysicalApplicationPath & "bin"
 
         Dim updatedScript As String = Script
-        Dim scriptVariables As String = ""
-
-        scriptVariables = CStr(DiscoverDependencies.Items(0).Selected) & ":" & CStr(DiscoverDependencies.Items(1).Selected) & ":" & CStr(DiscoverDependencies.Items(2).Selected)
+        Dim scriptVariables As String = CStr(DiscoverDependencies.Items(0).Selected) & ":" & CStr(DiscoverDependencies.Items(1).Selected) & ":" & CStr(DiscoverDependencies.Items(2).Selected)
 
         updatedScript = Replace(updatedScript, "[HostName]", Common.EscapeSingleQuotes(HostName))
         updatedScript = Replace(updatedScript, "[Dependencies]", Common.EscapeSingleQuotes(scriptVariables))
