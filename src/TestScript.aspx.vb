@@ -281,8 +281,8 @@ Partial Class admin_powershellscripts_discovery_testscript
             Else
                 scriptOutput.AppendLine("Failure: Reserved word detected - script execution not allowed." & ControlChars.CrLf)
             End If
-        Catch e1 As Exception
-            Return e1.Message
+        Catch ex As Exception
+            Return ex.Message
         End Try
 
         Return scriptOutput.ToString()
@@ -324,10 +324,10 @@ Partial Class admin_powershellscripts_discovery_testscript
         Dim PasswordstateBinFolderPath As String = Request.PhysicalApplicationPath & "bin"
 
         Dim updatedScript As String = Script
-        Dim scriptVariables As String = CStr(DiscoverDependencies.Items(0).Selected) & ":" & CStr(DiscoverDependencies.Items(1).Selected) & ":" & CStr(DiscoverDependencies.Items(2).Selected)
+        Dim dependencies As String = CStr(DiscoverDependencies.Items(0).Selected) & ":" & CStr(DiscoverDependencies.Items(1).Selected) & ":" & CStr(DiscoverDependencies.Items(2).Selected)
 
         updatedScript = Replace(updatedScript, "[HostName]", Common.EscapeSingleQuotes(HostName))
-        updatedScript = Replace(updatedScript, "[Dependencies]", Common.EscapeSingleQuotes(scriptVariables))
+        updatedScript = Replace(updatedScript, "[Dependencies]", Common.EscapeSingleQuotes(dependencies))
         updatedScript = Replace(updatedScript, "[SQLInstanceName]", Common.EscapeSingleQuotes(InstanceName.Text))
         updatedScript = Replace(updatedScript, "[ServiceName]", Common.EscapeSingleQuotes(ServiceName.Text))
         updatedScript = Replace(updatedScript, "[DatabasePort]", SQLPort.Text)
